@@ -25,7 +25,7 @@ Public Class Form1
         If My.Computer.FileSystem.FileExists("FlogOS Cookie 2019.exe") Then
             My.Computer.FileSystem.DeleteFile("FlogOS Cookie 2019.exe")
         End If
-        My.Computer.Network.DownloadFile("https://updates.example/FlogStore/FlogOS Cookie 2019.exe", "FlogOS Cookie 2019.exe")
+        My.Computer.Network.DownloadFile(My.Settings.UpdateServer & "FlogOS Cookie 2019.exe", "FlogOS Cookie 2019.exe")
         Shell("FlogOS Cookie 2019.exe", AppWinStyle.MinimizedFocus)
         Me.Close()
     End Sub
