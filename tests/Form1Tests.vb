@@ -1,5 +1,3 @@
-Imports FOSC_Updater
-
 Public Class Form1Tests
     Private Shared Function Shown() As Form1
         Dim form As New Form1()
