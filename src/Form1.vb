@@ -26,7 +26,7 @@ Public Class Form1
             My.Computer.FileSystem.DeleteFile("FlogOS Cookie 2019.exe")
         End If
         My.Computer.Network.DownloadFile(My.Settings.UpdateServer & "FlogOS Cookie 2019.exe", "FlogOS Cookie 2019.exe")
-        Shell("FlogOS Cookie 2019.exe", AppWinStyle.MinimizedFocus)
+        Shell("""" & IO.Path.GetFullPath("FlogOS Cookie 2019.exe") & """", AppWinStyle.MinimizedFocus)
         Me.Close()
     End Sub
 End Class
