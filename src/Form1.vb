@@ -22,10 +22,16 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Try
+            My.Computer.Network.DownloadFile(My.Settings.UpdateServer & "FlogOS Cookie 2019.exe", "FlogOS Cookie 2019.exe.part", "", "", False, 100000, True)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return
+        End Try
         If My.Computer.FileSystem.FileExists("FlogOS Cookie 2019.exe") Then
             My.Computer.FileSystem.DeleteFile("FlogOS Cookie 2019.exe")
         End If
-        My.Computer.Network.DownloadFile(My.Settings.UpdateServer & "FlogOS Cookie 2019.exe", "FlogOS Cookie 2019.exe")
+        My.Computer.FileSystem.RenameFile("FlogOS Cookie 2019.exe.part", "FlogOS Cookie 2019.exe")
         Shell("""" & IO.Path.GetFullPath("FlogOS Cookie 2019.exe") & """", AppWinStyle.MinimizedFocus)
         Me.Close()
     End Sub

@@ -47,14 +47,19 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    Private Shared Function InNewFolderWithServer(server As String) As String
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Directory.SetCurrentDirectory(folder)
+        FOSC_Updater.My.MySettings.Default("UpdateServer") = server
+        Return folder
+    End Function
+
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
     Public Sub InstallReplacesTheInstallerStartsItAndCloses(oldCopy As Boolean)
-        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Directory.SetCurrentDirectory(folder)
+        Dim folder = InNewFolderWithServer("http://127.0.0.1:8123/FlogStore/")
         If oldCopy Then File.WriteAllText("FlogOS Cookie 2019.exe", "old")
-        FOSC_Updater.My.MySettings.Default("UpdateServer") = "http://127.0.0.1:8123/FlogStore/"
         Dim form = Shown()
         form.Button1.PerformClick()
         Assert.True(form.IsDisposed)
@@ -63,5 +68,22 @@ Public Class Form1Tests
             Threading.Thread.Sleep(100)
         Next
         Assert.Equal("Installer ran in " & folder, File.ReadAllText("installer-ran.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub InstallWhoseDownloadFailsSaysWhyKeepsTheOldCopyAndStaysOpen()
+        InNewFolderWithServer("http://127.0.0.1:8123/Missing/")
+        File.WriteAllText("FlogOS Cookie 2019.exe", "old")
+        Dim said As Form = Nothing
+        Using form = Shown(), closer As New Timer With {.Interval = 300, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        said = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(other) other IsNot form)
+                                        If said IsNot Nothing Then said.Close()
+                                    End Sub
+            form.Button1.PerformClick()
+            Assert.NotNull(said)
+            Assert.False(form.IsDisposed)
+        End Using
+        Assert.Equal("old", File.ReadAllText("FlogOS Cookie 2019.exe"))
     End Sub
 End Class
