@@ -5,13 +5,13 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles PTitlePan.MouseDown
+    Private Sub PTitlePan_MouseDown(sender As Object, e As MouseEventArgs) Handles PTitlePan.MouseDown
         If (e.Button = MouseButtons.Left) Then
             loc = e.Location
         End If
     End Sub
 
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles PTitlePan.MouseMove
+    Private Sub PTitlePan_MouseMove(sender As Object, e As MouseEventArgs) Handles PTitlePan.MouseMove
         If (e.Button = MouseButtons.Left) Then
             PWindow.Location += e.Location - loc
         End If
